@@ -48,7 +48,7 @@ Public Class FormDivision
         If RadioButtonChoir.Checked Then divNbr = 4
         show_values(4)
     End Sub
-    Sub Set_defaultValues(ByVal div As Integer)
+    Shared Sub Set_defaultValues(ByVal div As Integer)
         With manual(div)
             .volMetresCubed = "2"
             .areaMetresSquared = "1.8"
@@ -69,13 +69,12 @@ Public Class FormDivision
         TextBoxFlowRate.Text = manual(div).flowRateDiv
     End Sub
     Private Sub Menu_SetDefaultValues_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_SetDefaltValues.Click
-        ' Divisions 0 to 4 are reset, but the text boxes keep showing the old values until
-        ' show_values runs again.
         Set_defaultValues(0)
         Set_defaultValues(1)
         Set_defaultValues(2)
         Set_defaultValues(3)
         Set_defaultValues(4)
+        show_values(divNbr)
     End Sub
     Private Sub TextBoxCubed_TextChanged(sender As Object, e As EventArgs) Handles TextBoxCubed.TextChanged
         str = TextBoxCubed.Text
@@ -109,7 +108,7 @@ Public Class FormDivision
         If str = "" Then str = "5"
         ' CInt rounds before the 1 to 20 check, so a numeric 0 or 25 stores "5", while values that
         ' round into 1 to 20 are stored as typed.
-        If Not IsNumeric(str) OrElse CInt(str) < 1 Or CInt(str) > 20 Then str = "5"
+        If Not IsNumeric(str) OrElse CInt(str) < 1 OrElse CInt(str) > 20 Then str = "5"
         manual(divNbr).flowRateDiv = str
         str = str.Replace(",", ".")
     End Sub
