@@ -106,9 +106,9 @@ Public Class FormDivision
     Private Sub TextBoxFlowRate_TextChanged(sender As Object, e As EventArgs) Handles TextBoxFlowRate.TextChanged
         str = TextBoxFlowRate.Text
         If str = "" Then str = "5"
-        ' CInt rounds before the 1 to 20 check, so a numeric 0 or 25 stores "5", while values that
-        ' round into 1 to 20 are stored as typed.
-        If Not IsNumeric(str) OrElse CInt(str) < 1 OrElse CInt(str) > 20 Then str = "5"
+        ' The number is rounded before the 1 to 20 check, so a numeric 0 or 25 stores "5", while
+        ' values that round into 1 to 20 are stored as typed.
+        If Not IsNumeric(str) OrElse Math.Round(CDbl(str)) < 1 OrElse Math.Round(CDbl(str)) > 20 Then str = "5"
         manual(divNbr).flowRateDiv = str
         str = str.Replace(",", ".")
     End Sub

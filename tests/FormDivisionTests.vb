@@ -38,7 +38,7 @@ Public Class FormDivisionTests
 
     <Fact>
     Public Sub FlowRateOutsideOneToTwentyOrNotANumberStoresFive()
-        For Each typed As String In {"a", "-", "0", "25"}
+        For Each typed As String In {"a", "-", "0", "25", "99999999999"}
             dialog.TextBoxFlowRate.Text = typed
             Assert.Equal("5", manual(1).flowRateDiv)
         Next
