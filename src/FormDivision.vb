@@ -112,13 +112,13 @@ Public Class FormDivision
         manual(divNbr).flowRateDiv = str
         str = str.Replace(",", ".")
     End Sub
-    Private Sub Label3_Click(sender As Object, e As EventArgs) Handles Label3.MouseHover
+    Private Sub Label3_MouseHover(sender As Object, e As EventArgs) Handles Label3.MouseHover
         Dim s As String = "This value determines the amount of damping applied to the reservoir bellows, and thus how quickly any" + Chr(13) + Chr(10) + _
                            "oscillations in wind pressure will die away following changes in wind demand.  A value in the range of 5 - 10 usually provides a good starting.Higher values give less oscillations."
         Me.ToolTip2.Show(s, Me)
     End Sub
 
-    Private Sub Label4_Click(sender As Object, e As EventArgs) Handles Label4.MouseHover
+    Private Sub Label4_MouseHover(sender As Object, e As EventArgs) Handles Label4.MouseHover
         Dim s As String = "This value determines the flow capacity of the generated wind-trunk between the reservoir and the wind-chest," + Chr(13) + Chr(10) + _
                           "and thus the drop in pressure when then wind demand is high (termed 'wind robbing')." + Chr(13) + Chr(10) + _
                           "Increasing this value increases the amount of 'wind robbing' under situations of high wind demand. " + Chr(13) + Chr(10) + _
