@@ -8,7 +8,6 @@ Public Class FormDivision
     ''' 3, Choir 4.
     ''' </summary>
     Private divNbr As Integer = 1
-    Dim db As Single
     Dim str As String
 
     Private Sub FormDivision_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
