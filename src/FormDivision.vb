@@ -61,8 +61,8 @@ Public Class FormDivision
     ''' manual(divNbr); call this only when divNbr equals div.
     ''' </summary>
     Private Sub show_values(ByVal div As Integer)
-        TextBoxCubed.Text = manual(div).volMetresCubed.ToString
-        TextBoxSquared.Text = manual(div).areaMetresSquared.ToString
+        TextBoxCubed.Text = manual(div).volMetresCubed
+        TextBoxSquared.Text = manual(div).areaMetresSquared
         TextBoxCoeff.Text = manual(div).dampingCoeff
         TextBoxDrop.Text = manual(div).pressureDrop
         TextBoxFlowRate.Text = manual(div).flowRateDiv
