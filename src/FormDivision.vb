@@ -112,22 +112,22 @@ Public Class FormDivision
         str = str.Replace(",", ".")
     End Sub
     Private Sub Label3_MouseHover(sender As Object, e As EventArgs) Handles Label3.MouseHover
-        Dim s As String = "This value determines the amount of damping applied to the reservoir bellows, and thus how quickly any" + Chr(13) + Chr(10) + _
+        Dim s As String = "This value determines the amount of damping applied to the reservoir bellows, and thus how quickly any" + vbCrLf + _
                            "oscillations in wind pressure will die away following changes in wind demand.  A value in the range of 5 - 10 usually provides a good starting.Higher values give less oscillations."
         Me.ToolTip2.Show(s, Me)
     End Sub
 
     Private Sub Label4_MouseHover(sender As Object, e As EventArgs) Handles Label4.MouseHover
-        Dim s As String = "This value determines the flow capacity of the generated wind-trunk between the reservoir and the wind-chest," + Chr(13) + Chr(10) + _
-                          "and thus the drop in pressure when then wind demand is high (termed 'wind robbing')." + Chr(13) + Chr(10) + _
-                          "Increasing this value increases the amount of 'wind robbing' under situations of high wind demand. " + Chr(13) + Chr(10) + _
+        Dim s As String = "This value determines the flow capacity of the generated wind-trunk between the reservoir and the wind-chest," + vbCrLf + _
+                          "and thus the drop in pressure when then wind demand is high (termed 'wind robbing')." + vbCrLf + _
+                          "Increasing this value increases the amount of 'wind robbing' under situations of high wind demand. " + vbCrLf + _
                           "A value in the range of 1 - 10 usually provides a good starting point."
         Me.ToolTip2.Show(s, Me)
     End Sub
     Private Sub Label7_Max_Flow(sender As Object, e As EventArgs) Handles Label7.MouseHover
-        Dim s As String = "The flow rate through the pipework can be randomized so that it fluctuates slightly in realtime, imparting movement to the speech of the pipes. This parameter determines the" + Chr(13) + Chr(10) + _
-                        "maximum amount by which the flow is allowed to vary, specified as a percentage of the" + Chr(13) + Chr(10) + _
-                        "normal flow." + Chr(13) + Chr(10) + _
+        Dim s As String = "The flow rate through the pipework can be randomized so that it fluctuates slightly in realtime, imparting movement to the speech of the pipes. This parameter determines the" + vbCrLf + _
+                        "maximum amount by which the flow is allowed to vary, specified as a percentage of the" + vbCrLf + _
+                        "normal flow." + vbCrLf + _
                         "A setting in the range 2- 8 may be a good starting point. "
         Me.ToolTip2.Show(s, Me)
     End Sub
@@ -135,7 +135,7 @@ Public Class FormDivision
         FormMain.KeyActionNoiseWanted = Me.CheckBoxKeyAction.Checked
     End Sub
     Private Sub CheckBoxKeyAction_tooltip(sender As Object, e As EventArgs) Handles CheckBoxKeyAction.MouseHover
-        Dim s As String = "This setting determines whether each of the" + Chr(13) + Chr(10) + _
+        Dim s As String = "This setting determines whether each of the" + vbCrLf + _
                            "division’s keys will trigger a random ‘pipe’ from a special rank (rankID = 100)"
         Me.ToolTip2.Show(s, Me)
     End Sub
